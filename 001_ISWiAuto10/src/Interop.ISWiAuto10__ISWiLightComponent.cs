@@ -1,0 +1,21 @@
+namespace ISWiAuto10
+{
+    using PIA = System.Runtime.InteropServices;
+    using RCS = System.Runtime.CompilerServices;
+    using SC = System.Collections;
+
+    [PIA::ComImport, PIA::Guid("D652EEFF-8FB9-4D76-B30A-AFF32D8D9F3C"), PIA::InterfaceType(PIA::ComInterfaceType.InterfaceIsDual), PIA::TypeLibType(PIA::TypeLibTypeFlags.FHidden | PIA::TypeLibTypeFlags.FDual | PIA::TypeLibTypeFlags.FNonExtensible | PIA::TypeLibTypeFlags.FDispatchable)]
+    public interface _ISWiLightComponent
+    {
+        [RCS::MethodImpl(RCS::MethodImplOptions.InternalCall), PIA::DispId(0x60030013), PIA::TypeLibFunc(0x40)]
+        [return: PIA::MarshalAs(PIA::UnmanagedType.BStr)]
+        string AddFile([PIA::In, PIA::MarshalAs(PIA::UnmanagedType.BStr)] string FileName);
+        [RCS::MethodImpl(RCS::MethodImplOptions.InternalCall), PIA::DispId(0x60030014), PIA::TypeLibFunc(0x40)]
+        void AttachToFeature([PIA::In, PIA::Out, PIA::MarshalAs(PIA::UnmanagedType.BStr)] ref string strFeatureName);
+        [RCS::MethodImpl(RCS::MethodImplOptions.InternalCall), PIA::DispId(0x60030015), PIA::TypeLibFunc(0x40)]
+        void save();
+        [RCS::MethodImpl(RCS::MethodImplOptions.InternalCall), PIA::DispId(0x60030016), PIA::TypeLibFunc(0x40)]
+        [return: PIA::MarshalAs(PIA::UnmanagedType.Interface)]
+        ISWiComponent GetISWiComponent();
+    }
+}
