@@ -91,6 +91,25 @@ namespace ISWiAuto10 {
     [System.Runtime.InteropServices.GuidAttribute("255E369F-79CA-4909-B908-62570DB7233B")]
     public class ISWiFeatureClass : _ISWiFeature, ISWiFeature, IsmAutoLib.IProObjectCallbackNeptune {
         
+        [System.Runtime.CompilerServices.SpecialNameAttribute()]
+        public virtual extern void _VtblGap7_3();
+        
+        public virtual extern string Name {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+        }
+        
+        public virtual extern ISWiAuto10.ISWiFeatures Features {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+        }
+        
+        public virtual extern ISWiAuto10.ISWiComponents ISWiComponents {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+        }
+        
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(0x68030024)]
         [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)]
@@ -183,6 +202,16 @@ namespace ISWiAuto10 {
     [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     public class ISWiFeaturesClass : _ISWiFeatures, ISWiFeatures, System.Collections.IEnumerable {
+        
+        public virtual extern ISWiAuto10.ISWiFeature this[object Index] {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+        }
+        
+        public virtual extern int Count {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+        }
         
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]

@@ -6,8 +6,25 @@ namespace ISWiAuto10
     [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)2)]
     [System.Runtime.InteropServices.ClassInterfaceAttribute((System.Int16)0)]
     [System.Runtime.InteropServices.GuidAttribute("DFA53A8C-4FF9-4D81-A803-3D1A9A312F19")]
-    public class ISWiProjectClass : _ISWiProject, ISWiProject, __ISWiProject_Event, ISAPPSERVICESLib.IStringTableEvents, ISWIBUILDLib.IBuildEvent
+    // __ISWiProject_Event is not listed: its events share their names with the IBuildEvent methods
+    // below, and C# can't rename an event implementation in an extern class.
+    public class ISWiProjectClass : _ISWiProject, ISWiProject, ISAPPSERVICESLib.IStringTableEvents, ISWIBUILDLib.IBuildEvent
     {
+        [System.Runtime.CompilerServices.SpecialName]
+        public virtual extern void _VtblGap7_6();
+        
+        public virtual extern ISWiFeatures ISWiFeatures
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+        }
+        
+        public virtual extern ISWiComponents ISWiComponents
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+        }
+        
         [System.Runtime.InteropServices.DispIdAttribute(1610809377)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int CloseProject();

@@ -385,7 +385,6 @@ namespace ISWiAuto10 {
     /// COM object.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void __ISWiProject_StatusMessageEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string sMessage, [System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] ref bool pbCancel);
     
     /// <summary>
@@ -393,7 +392,6 @@ namespace ISWiAuto10 {
     /// COM object.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void __ISWiProject_ProgressIncrementEventHandler([System.Runtime.InteropServices.In()] int lIncrement, [System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] ref bool pbCancel);
     
     /// <summary>
@@ -401,7 +399,6 @@ namespace ISWiAuto10 {
     /// COM object.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void __ISWiProject_ProgressMaxEventHandler([System.Runtime.InteropServices.In()] int lMax, [System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] ref bool pbCancel);
     
     /// <summary>
@@ -444,7 +441,6 @@ namespace ISWiAuto10 {
     /// COM object.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void __ISWiRelease_StatusMessageEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string sMessage, [System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] ref bool pbCancel);
     
     /// <summary>
@@ -452,7 +448,6 @@ namespace ISWiAuto10 {
     /// COM object.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void __ISWiRelease_ProgressIncrementEventHandler([System.Runtime.InteropServices.In()] int lIncrement, [System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] ref bool pbCancel);
     
     /// <summary>
@@ -460,7 +455,6 @@ namespace ISWiAuto10 {
     /// COM object.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void __ISWiRelease_ProgressMaxEventHandler([System.Runtime.InteropServices.In()] int lMax, [System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] ref bool pbCancel);
     
     /// <summary>

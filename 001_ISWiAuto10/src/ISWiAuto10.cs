@@ -464,6 +464,12 @@ namespace ISWiAuto10
     [Guid("BE8ECE88-47F0-439B-83D1-ABDDD2B34C25")]
     public class ISWiComponentClass : _ISWiComponent, ISWiComponent
     {
+        public virtual extern string Name
+        {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
         [DispId(1610809395)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [return: MarshalAs(UnmanagedType.Interface)]
@@ -575,6 +581,8 @@ namespace ISWiAuto10
     [ComImport]
     public class ISWiCustomActionClass : _ISWiCustomAction, ISWiCustomAction, IsmAutoLib.ICustomActionEvents
     {
+        [SpecialName]
+        public virtual extern void _VtblGap7_3();
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern bool IsReplaceExistingBinaryEntry([In, MarshalAs(UnmanagedType.BStr)] string bstrBinary);
     }

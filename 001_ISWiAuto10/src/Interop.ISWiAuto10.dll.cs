@@ -15,8 +15,12 @@ namespace ISWiAuto10
 
     [ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("ISWiAuto10.__ISWiRelease\0\0"), Guid("545DB962-FA49-4F31-99EB-FD69F4A5BD98")]
     [ComImport]
-    public class ISWiReleaseClass : ISWiRelease, _ISWiRelease, ISWIBUILDLib.IBuildEvent, __ISWiRelease_Event
+    // __ISWiRelease_Event is not listed: its events share their names with the IBuildEvent methods
+    // below, and C# can't rename an event implementation in an extern class.
+    public class ISWiReleaseClass : ISWiRelease, _ISWiRelease, ISWIBUILDLib.IBuildEvent
     {
+        [SpecialName]
+        public virtual extern void _VtblGap7_3();
         [DispId(0x6003005F), MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Build();
         [DispId(0x60030060), MethodImpl(MethodImplOptions.InternalCall)]
