@@ -352,16 +352,14 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim i As Integer
 
-        i = 0
-        ' Removing an item shifts the later items up by one index, so the scan restarts at 0 after
-        ' each removal. For example, removing item 2 moves item 3 into slot 2.
-        While i <= ListBox1.Items.Count() - 1
+        ' Removing an item shifts the later items up by one index, and Mono's list box leaves their
+        ' selection marks where they were, so the scan runs from the last item down to 0.
+        i = ListBox1.Items.Count() - 1
+        While i >= 0
             If ListBox1.GetSelected(i) Then
                 ListBox1.Items.RemoveAt(i)
-                i = 0
-            Else
-                i = i + 1
             End If
+            i = i - 1
         End While
 
     End Sub
