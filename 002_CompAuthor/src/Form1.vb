@@ -713,7 +713,7 @@ Public Class Form1
         Try
 
             For Each ISMfeature In ISWiProject.ISWiFeatures
-                For Each CompOnly As ISWiAuto10.ISWiComponentClass In ISMfeature.ISWiComponents
+                For Each CompOnly As ISWiAuto10.ISWiComponent In ISMfeature.ISWiComponents
 
                     MyString = CompOnly.Name
                     CompArray(CompCount) = MyString
@@ -781,7 +781,7 @@ Public Class Form1
         Dim i As Integer
         Dim pFeatures As Object
         Dim ISWiFeature2 As ISWiAuto10.ISWiFeature
-        Dim ISWiComponent As ISWiAuto10.ISWiComponentClass
+        Dim ISWiComponent As ISWiAuto10.ISWiComponent
         Dim ISMComponent As String
         Dim oNode As TreeNode
         Dim MyString As String
@@ -861,7 +861,7 @@ Public Class Form1
         CompCount = 0
         Try
 
-            For Each CompOnly As ISWiAuto10.ISWiComponentClass In ISWiProject.ISWiComponents
+            For Each CompOnly As ISWiAuto10.ISWiComponent In ISWiProject.ISWiComponents
                 retstr = CompOnly.Name
                 CompArray(CompCount) = retstr
                 CompCount = CompCount + 1
