@@ -758,7 +758,7 @@ Public Class Form1
         ' Sorted with the default string comparison before the branch is rebuilt.
         System.Array.Sort(strArr)
 
-        CompOnlyNode.Nodes.Remove(CompOnlyNode)
+        TreeView1.Nodes.Remove(CompOnlyNode)
         CompOnlyNode = TreeView1.Nodes.Add("Components")
         CompOnlyNode.ImageIndex = 0
         CompOnlyNode.SelectedImageIndex = 0
@@ -900,7 +900,7 @@ Public Class Form1
         Next ct
         System.Array.Sort(strArr)
 
-        CompOnlyNode.Nodes.Remove(CompOnlyNode)
+        TreeView1.Nodes.Remove(CompOnlyNode)
         CompOnlyNode = TreeView1.Nodes.Add("Components")
         CompOnlyNode.ImageIndex = 0
         CompOnlyNode.SelectedImageIndex = 0
