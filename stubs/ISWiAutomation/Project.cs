@@ -176,12 +176,13 @@ namespace ISWiAutomation
         public string GenerateGUID() { throw new NotSupportedException(); }
     }
 
-    public class Feature : ISWiFeature
+    /// <summary>A row of a table whose key column is named like the table: its key is its Name.</summary>
+    public abstract class Row
     {
-        private readonly Project project;
-        private readonly XElement row;
+        internal readonly Project project;
+        internal readonly XElement row;
 
-        internal Feature(Project project, XElement row)
+        internal Row(Project project, XElement row)
         {
             this.project = project;
             this.row = row;
@@ -189,8 +190,13 @@ namespace ISWiAutomation
 
         public string Name
         {
-            get { return project.Get(row, "Feature"); }
+            get { return project.Get(row, (string)row.Parent.Attribute("name")); }
         }
+    }
+
+    public class Feature : Row, ISWiFeature
+    {
+        internal Feature(Project project, XElement row) : base(project, row) { }
 
         public ISWiFeatures Features
         {
@@ -231,23 +237,12 @@ namespace ISWiAutomation
     /// A Component row. The properties that CompAuthor sets write its columns, the flags its
     /// Windows Installer Attributes bits.
     /// </summary>
-    public class Component : ISWiComponent
+    public class Component : Row, ISWiComponent
     {
         internal const int SharedBit = 8;
         private const int SourceBits = 3, RegistryKeyPath = 4, OdbcKeyPath = 32, TransitiveBit = 64, NeverOverwriteBit = 128, Bits64 = 256;
-        private readonly Project project;
-        private readonly XElement row;
 
-        internal Component(Project project, XElement row)
-        {
-            this.project = project;
-            this.row = row;
-        }
-
-        public string Name
-        {
-            get { return project.Get(row, "Component"); }
-        }
+        internal Component(Project project, XElement row) : base(project, row) { }
 
         public ISWiFiles ISWiFiles
         {
@@ -310,22 +305,10 @@ namespace ISWiAutomation
         public void ImportINIFile(string INIFile, string DirectoryID = "") { throw new NotSupportedException(); }
     }
 
-    public class File : ISWiFile
+    /// <summary>A File row; its Name is its key.</summary>
+    public class File : Row, ISWiFile
     {
-        private readonly Project project;
-        private readonly XElement row;
-
-        internal File(Project project, XElement row)
-        {
-            this.project = project;
-            this.row = row;
-        }
-
-        /// <summary>The file's key in the File table.</summary>
-        public string Name
-        {
-            get { return project.Get(row, "File"); }
-        }
+        internal File(Project project, XElement row) : base(project, row) { }
 
         public string get_Attributes() { throw new NotSupportedException(); }
         public void set_Attributes(ref string p0) { throw new NotSupportedException(); }
