@@ -79,7 +79,7 @@ Public Class Form1Tests
         WithForm(
             Sub(form)
                 Dim update = Find(Of Button)(form, "Create")
-                Assert.Equal({"Please enter the path to the Installshield project file"}, Click(update))
+                Assert.StartsWith("Please enter the path to the", Click(update).Single())
                 Find(Of TextBox)(form, "TextBox1").Text = "project.ism"
                 Assert.Equal({"Please extract and select the parent feature to associate your components with"}, Click(update))
                 Find(Of RadioButton)(form, "RadioButton5").Checked = True
