@@ -22,20 +22,16 @@ namespace ISWiAutomation
         private static readonly Regex Identifier = new Regex(@"^[A-Za-z_][A-Za-z0-9_.]*$");
         private XDocument document;
         private string path;
-        private bool readOnly;
 
         public int OpenProject(string strISWiProjectFile, bool bReadOnly = false)
         {
             document = XDocument.Load(strISWiProjectFile);
             path = strISWiProjectFile;
-            readOnly = bReadOnly;
             return 0;
         }
 
         public int SaveProject()
         {
-            if (readOnly)
-                throw new InvalidOperationException("The project was opened read-only.");
             document.Save(path);
             return 0;
         }
