@@ -81,7 +81,7 @@ namespace ISWiAuto10
                 int index = 0;
                 __ISWiProject_SinkHelper helper = null;
 
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for(index = 0; index < count; index++)
                 {
                     helper = (__ISWiProject_SinkHelper) m_aEventSinkHelpers[index];
@@ -125,7 +125,7 @@ namespace ISWiAuto10
                 int index = 0;
                 __ISWiProject_SinkHelper helper = null;
 
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for(index = 0; index < count; index++)
                 {
                     helper = (__ISWiProject_SinkHelper) m_aEventSinkHelpers[index];
@@ -169,7 +169,7 @@ namespace ISWiAuto10
                 int index = 0;
                 __ISWiProject_SinkHelper helper = null;
 
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for(index = 0; index < count; index++)
                 {
                     helper = (__ISWiProject_SinkHelper) m_aEventSinkHelpers[index];
@@ -283,7 +283,7 @@ namespace ISWiAuto10
                 int index = 0;
                 __ISWiRelease_SinkHelper helper = null;
 
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for(index = 0; index < count; index++)
                 {
                     helper = (__ISWiRelease_SinkHelper) m_aEventSinkHelpers[index];
@@ -327,7 +327,7 @@ namespace ISWiAuto10
                 int index = 0;
                 __ISWiRelease_SinkHelper helper = null;
 
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for(index = 0; index < count; index++)
                 {
                     helper = (__ISWiRelease_SinkHelper) m_aEventSinkHelpers[index];
@@ -371,7 +371,7 @@ namespace ISWiAuto10
                 int index = 0;
                 __ISWiRelease_SinkHelper helper = null;
 
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for(index = 0; index < count; index++)
                 {
                     helper = (__ISWiRelease_SinkHelper) m_aEventSinkHelpers[index];
