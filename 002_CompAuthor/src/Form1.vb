@@ -458,9 +458,9 @@ Public Class Form1
 
     Private Sub Button4_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.MouseHover
         ' Delays are in milliseconds: the tip shows after 1000, stays for 5000, and takes 500
-        ' between tips. A new ToolTip is made on every hover.
+        ' between tips. Each handler makes its ToolTip once, and the form's components dispose it.
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -473,7 +473,7 @@ Public Class Form1
 
     Private Sub TextBox1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -485,7 +485,7 @@ Public Class Form1
 
     Private Sub Button5_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -496,7 +496,7 @@ Public Class Form1
     End Sub
     Private Sub GroupBox2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox2.MouseHover
         Const cDelay As Integer = 0, initDelay As Integer = 0, reshowDelay As Integer = 0
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -508,7 +508,7 @@ Public Class Form1
 
     Private Sub TreeView1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles TreeView1.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -520,7 +520,7 @@ Public Class Form1
 
     Private Sub TextBox5_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -532,7 +532,7 @@ Public Class Form1
 
     Private Sub TextBox3_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -544,7 +544,7 @@ Public Class Form1
 
     Private Sub TextBox7_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox7.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -556,7 +556,7 @@ Public Class Form1
 
     Private Sub TextBox6_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox6.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -568,7 +568,7 @@ Public Class Form1
 
     Private Sub ComboBox1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -580,7 +580,7 @@ Public Class Form1
 
     Private Sub Button6_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -592,9 +592,9 @@ Public Class Form1
 
     Private Sub TextBox2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox2.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 5000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
-        toolTip1.AutoPopDelay = cDelay
+        toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
         toolTip1.ShowAlways = True
 
@@ -604,7 +604,7 @@ Public Class Form1
 
     Private Sub Button1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -616,7 +616,7 @@ Public Class Form1
 
     Private Sub Button2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -628,7 +628,7 @@ Public Class Form1
 
     Private Sub ComboBox6_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox6.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
@@ -807,7 +807,7 @@ Public Class Form1
 
     Private Sub ComboBox7_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox7.MouseHover
         Const cDelay As Integer = 5000, initDelay As Integer = 1000, reshowDelay As Integer = 500
-        Dim toolTip1 As ToolTip = New ToolTip
+        Static toolTip1 As ToolTip = New ToolTip(Me.components)
         toolTip1.AutoPopDelay = cDelay
         toolTip1.InitialDelay = initDelay
         toolTip1.ReshowDelay = reshowDelay
