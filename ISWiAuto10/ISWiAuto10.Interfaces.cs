@@ -6,7 +6,7 @@ namespace ISWiAuto10 {
     /// Lists the properties of SQL servers that the connection requires at installation
     /// time.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("B09795F3-3296-42DE-82C2-EA5842EDE233")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _ISWiSISProperty {
@@ -35,7 +35,7 @@ namespace ISWiAuto10 {
     /// Represents an SQL connection. This interface is used to represent connection info
     /// stored in SWIProduct.isw project.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("E194C59B-CC8C-4F30-87F7-02B52265BE40")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _ISWiSQLConnection {
@@ -79,7 +79,7 @@ namespace ISWiAuto10 {
     /// <summary>
     /// Represents an SQL requirement, to which you can add properties.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("AEB40A49-1552-47D5-8166-EC42BBCE6CEF")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _ISWiSQLRequirement {
@@ -97,7 +97,7 @@ namespace ISWiAuto10 {
     /// person setting it up to specify any replacements (for example, for database
     /// name) that are desired.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("F3F05502-45D6-46B8-BAB8-E3D4B2675FD8")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _ISWiSQLScript {
@@ -124,7 +124,7 @@ namespace ISWiAuto10 {
     /// Represents a collection of custom actions within an InstallScript MSI project
     /// sequence.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("6A9B11C2-AF9E-49B5-9E68-F00FBB1B1139")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _ISWiSequence : System.Collections.IEnumerable {
@@ -149,7 +149,7 @@ namespace ISWiAuto10 {
         /// Provides an Enumerator to allow each loops.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(-4)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarsh" +
             "alers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime)]
@@ -160,7 +160,7 @@ namespace ISWiAuto10 {
     /// Exposes the record object in the InstallExecuteSequence or InstallUISequence
     /// Windows Installer tables.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("75D57DDC-4FAD-4784-A0E0-0CFFE9BA25D6")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _ISWiSequenceRecord {
@@ -176,7 +176,7 @@ namespace ISWiAuto10 {
     /// <summary>
     /// Represents the collection of Setup.exe types available to the user.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("AD918655-30F8-4FF9-8393-023AE92D0AD6")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _ISWiSetupTypes : System.Collections.IEnumerable {
@@ -185,7 +185,7 @@ namespace ISWiAuto10 {
         /// Enumerator for the collection.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(-4)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarsh" +
             "alers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime)]
@@ -196,7 +196,7 @@ namespace ISWiAuto10 {
     /// Represents the collection of external files which are downloaded along with the
     /// Setup.exe.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("DB5C6032-6345-45F6-B730-9AAB3E2ACFBD")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _ISWiSetupFiles : System.Collections.IEnumerable {
@@ -205,7 +205,7 @@ namespace ISWiAuto10 {
         /// Enumerator for the collection.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(-4)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarsh" +
             "alers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime)]
@@ -216,7 +216,7 @@ namespace ISWiAuto10 {
     /// Represents the collection of Shortcuts. Each shortcut is a separate item in the
     /// Shortcut table.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("5745A76A-064E-4802-B445-72F7120C4847")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _ISWiShortcuts : System.Collections.IEnumerable {
@@ -225,7 +225,7 @@ namespace ISWiAuto10 {
         /// Enumerator provides support to each loops.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(-4)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarsh" +
             "alers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime)]
@@ -236,7 +236,7 @@ namespace ISWiAuto10 {
     /// Represents a collection of IswiAutoUpgradeEntry objects. This interface provides
     /// a means of adding new objects and removing existing ones.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("11898A24-F2F2-4B27-AC5A-6FF9E2A218DF")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _IswiAutoUpgradeEntries : System.Collections.IEnumerable {
@@ -264,7 +264,7 @@ namespace ISWiAuto10 {
         /// Used internally to provide enumerator support.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(-4)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarsh" +
             "alers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime)]
@@ -274,7 +274,7 @@ namespace ISWiAuto10 {
     /// <summary>
     /// Represents an upgrade entry which can be modified during automation.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("62018832-C7C0-4DE3-9A82-17ACE7F95BAB")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _IswiAutoUpgradeEntry {
@@ -310,7 +310,7 @@ namespace ISWiAuto10 {
     /// Represents a collection of UpgradeTable objects. This interface provides a means
     /// of adding new entries and removing existing entries.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("9C30B6AE-06A0-45E3-8622-B25EFB8EA04E")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _IswiUpgradeTableEntries : System.Collections.IEnumerable {
@@ -338,7 +338,7 @@ namespace ISWiAuto10 {
         /// Used internally to provide enumerator support.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(-4)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarsh" +
             "alers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime)]
@@ -348,7 +348,7 @@ namespace ISWiAuto10 {
     /// <summary>
     /// Represents an upgrade table entry which can be modified during automation.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("2FBE0BF3-AE92-412C-9268-7FE1BFB867C9")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _IswiUpgradeTableEntry {
@@ -405,8 +405,8 @@ namespace ISWiAuto10 {
     /// Allows the project to inform the client of actions the project is taking during
     /// an automation session.
     /// </summary>
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(((short)(2)))]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4240)))]
+    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4240)]
     [System.Runtime.InteropServices.GuidAttribute("D9A0E8DC-411B-4622-A3FF-4869CDF196B1")]
     [System.Runtime.InteropServices.ComImport()]
     public interface __ISWiProject {
@@ -461,8 +461,8 @@ namespace ISWiAuto10 {
     /// Allows the project to inform the client of actions the project is taking during
     /// an automation session.
     /// </summary>
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(((short)(2)))]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4240)))]
+    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4240)]
     [System.Runtime.InteropServices.GuidAttribute("39FC6BF0-B483-449A-A352-B3471FF8C2A8")]
     [System.Runtime.InteropServices.ComImport()]
     public interface __ISWiRelease {

@@ -44,7 +44,7 @@ namespace ISWiAuto10 {
         ISWiSQLConnection AddSQLServerConnection([In] [MarshalAs(UnmanagedType.BStr)] string strConnectionName);
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610809388)]
-        [TypeLibFunc(0x40)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         [return: MarshalAs(UnmanagedType.Interface)]
         ISWiLightComponent LightComponentCreator([In] [MarshalAs(UnmanagedType.BStr)] string ComponentKey);
         [MethodImpl(MethodImplOptions.InternalCall)]
@@ -116,7 +116,7 @@ namespace ISWiAuto10 {
         void set_UpgradeCode([In] [Out] [MarshalAs(UnmanagedType.BStr)] ref string p0);
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610809392)]
-        [TypeLibFunc(0x40)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         int CreatePatch([In] [MarshalAs(UnmanagedType.BStr)] string strPCPFile, [In] [MarshalAs(UnmanagedType.BStr)] string strPatchFile, [In] [MarshalAs(UnmanagedType.BStr)] string strLogFile, [In] bool bCreateUpdateExe);
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610809393)]
@@ -252,7 +252,7 @@ namespace ISWiAuto10 {
     public interface _ISWiReleases : IEnumerable {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(-4)]
-        [TypeLibFunc(0x40)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType=
             "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new IEnumerator GetEnumerator();
@@ -264,7 +264,7 @@ namespace ISWiAuto10 {
     public interface _ISWiSISProperties : IEnumerable {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(-4)]
-        [TypeLibFunc(0x40)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType=
             "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new IEnumerator GetEnumerator();

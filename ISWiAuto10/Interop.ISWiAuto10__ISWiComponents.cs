@@ -7,7 +7,7 @@ namespace ISWiAuto10
     [PIA::ComImport, PIA::Guid("9CF32D96-54C1-4BA9-A565-97AE15A15445"), PIA::InterfaceType(PIA::ComInterfaceType.InterfaceIsDual), PIA::TypeLibType(PIA::TypeLibTypeFlags.FHidden | PIA::TypeLibTypeFlags.FDual | PIA::TypeLibTypeFlags.FNonExtensible | PIA::TypeLibTypeFlags.FDispatchable)]
     public interface _ISWiComponents : SC::IEnumerable
     {
-        [RCS::MethodImpl(RCS::MethodImplOptions.InternalCall), PIA::TypeLibFunc(0x40), PIA::DispId(-4)]
+        [RCS::MethodImpl(RCS::MethodImplOptions.InternalCall), PIA::TypeLibFunc(PIA::TypeLibFuncFlags.FHidden), PIA::DispId(-4)]
         [return: PIA::MarshalAs(PIA::UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new SC::IEnumerator GetEnumerator();
     }
