@@ -13,22 +13,22 @@ namespace ISWiAuto10
         public __ISWiProject_ProgressIncrementEventHandler m_ProgressIncrementDelegate;
         public int m_dwCookie;
 
-        public void StatusMessage(string a, ref bool b)
+        public void StatusMessage(string sMessage, ref bool pbCancel)
         {
             if (m_StatusMessageDelegate != null)
-                m_StatusMessageDelegate(a, ref b);
+                m_StatusMessageDelegate(sMessage, ref pbCancel);
         }
 
-        public void ProgressMax(int a, ref bool b)
+        public void ProgressMax(int lMax, ref bool pbCancel)
         {
             if (m_ProgressMaxDelegate != null)
-                m_ProgressMaxDelegate(a, ref b);
+                m_ProgressMaxDelegate(lMax, ref pbCancel);
         }
 
-        public void ProgressIncrement(int a, ref bool b)
+        public void ProgressIncrement(int lIncrement, ref bool pbCancel)
         {
             if (m_ProgressIncrementDelegate != null)
-                m_ProgressIncrementDelegate(a, ref b);
+                m_ProgressIncrementDelegate(lIncrement, ref pbCancel);
         }
 
         internal __ISWiProject_SinkHelper()
@@ -50,11 +50,9 @@ namespace ISWiAuto10
 
         private void Init()
         {
-            UCOMIConnectionPoint tmp;
             Guid g = new Guid(0xD9A0E8DC, 0x411B, 0x4622, 0xA3, 0xFF, 0x48, 0x69, 0xCD, 0xF1, 0x96, 0xB1);
-            m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
+            m_ConnectionPointContainer.FindConnectionPoint(ref g, out m_ConnectionPoint);
 
-            m_ConnectionPoint = (UCOMIConnectionPoint) tmp;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
@@ -215,22 +213,22 @@ namespace ISWiAuto10
         public __ISWiRelease_ProgressIncrementEventHandler m_ProgressIncrementDelegate;
         public int m_dwCookie;
 
-        public void StatusMessage(string a, ref bool b)
+        public void StatusMessage(string sMessage, ref bool pbCancel)
         {
             if (m_StatusMessageDelegate != null)
-                m_StatusMessageDelegate(a, ref b);
+                m_StatusMessageDelegate(sMessage, ref pbCancel);
         }
 
-        public void ProgressMax(int a, ref bool b)
+        public void ProgressMax(int lMax, ref bool pbCancel)
         {
             if (m_ProgressMaxDelegate != null)
-                m_ProgressMaxDelegate(a, ref b);
+                m_ProgressMaxDelegate(lMax, ref pbCancel);
         }
 
-        public void ProgressIncrement(int a, ref bool b)
+        public void ProgressIncrement(int lIncrement, ref bool pbCancel)
         {
             if (m_ProgressIncrementDelegate != null)
-                m_ProgressIncrementDelegate(a, ref b);
+                m_ProgressIncrementDelegate(lIncrement, ref pbCancel);
         }
 
         internal __ISWiRelease_SinkHelper()
@@ -252,11 +250,9 @@ namespace ISWiAuto10
 
         private void Init()
         {
-            UCOMIConnectionPoint tmp;
             Guid g = new Guid(0x39FC6BF0, 0xB483, 0x449A, 0xA3, 0x52, 0xB3, 0x47, 0x1F, 0xF8, 0xC2, 0xA8);
-            m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
+            m_ConnectionPointContainer.FindConnectionPoint(ref g, out m_ConnectionPoint);
 
-            m_ConnectionPoint = (UCOMIConnectionPoint) tmp;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
