@@ -191,14 +191,12 @@ namespace ISWiAuto10
         public __ISWiProject_EventProvider(Object container)
         {
             m_ConnectionPointContainer = (UCOMIConnectionPointContainer) container;
-            return;
         }
 
         public void Dispose()
         {
             typeof(object).GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
             GC.SuppressFinalize(this);
-            return;
         }
     }
     #endregion
@@ -391,14 +389,12 @@ namespace ISWiAuto10
         public __ISWiRelease_EventProvider(Object container)
         {
             m_ConnectionPointContainer = (UCOMIConnectionPointContainer) container;
-            return;
         }
 
         public void Dispose()
         {
             typeof(object).GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
             GC.SuppressFinalize(this);
-            return;
         }
     }
     #endregion
