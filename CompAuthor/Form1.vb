@@ -97,8 +97,8 @@ Public Class Form1
         Dim InstallerArg, MergeArg As Boolean
 
         Dim oISWiComponent, oISWiFile As Object
-        Dim ISMComponent, ISMFile, ISMFeature As String
-        Dim szExtract As Boolean = False
+        Dim ISMComponent, ISMFile, ISMFileSource As String
+        Dim bExtract As Boolean = False
 
         Me.Create.Cursor = Cursors.WaitCursor
         InstallerArg = False
@@ -195,13 +195,11 @@ Public Class Form1
             Dim feature, maxstringundx As Integer
             maxstringundx = strArr1.Length
             ISWiFeature = ISWiProject.ISWiFeatures.Item(strArr1(0))
-            Dim sub1 As String
-            Dim sub2 As String
+            Dim szSubFeature As String
             For feature = 1 To maxstringundx - 1
-                sub1 = ISWiFeature.Name
                 pParentFS = ISWiFeature.Features
-                sub2 = strArr1(feature)
-                ISWiFeature = pParentFS.Item(sub2)
+                szSubFeature = strArr1(feature)
+                ISWiFeature = pParentFS.Item(szSubFeature)
                 If ProgressBar1.Value < 50 Then
                     ProgressBar1.Value = ProgressBar1.Value + 3
                 End If
@@ -242,9 +240,9 @@ Public Class Form1
                 oISWiComponent = ISWiProject.AddComponent(ISMComponent)
                 ' The file source is the path variable plus the file name, for example
                 ' "<PATHVAR>\app.dll" with the default text.
-                ISMFeature = szPathVar + "\" + ISMFile
+                ISMFileSource = szPathVar + "\" + ISMFile
                 Try
-                    oISWiFile = oISWiComponent.AddFile(ISMFeature)
+                    oISWiFile = oISWiComponent.AddFile(ISMFileSource)
                 Catch ex As Exception
                     MessageBox.Show(vbCrLf + ex.Message + "Try entering a unique suffix to the component or check if the component name is valid", szTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     ProgressBar1.Visible = False
@@ -319,7 +317,7 @@ Public Class Form1
             ProgressBar1.Value = ProgressBar1.Value + 5
 
             MessageBox.Show("The project has been saved, Please wait while the Feature and Component Table is updated", szTitle, MessageBoxButtons.OK, MessageBoxIcon.Information)
-            szExtract = True
+            bExtract = True
         End If
         ' The project is closed before the tree refresh, which opens the file again and reads the
         ' saved state.
@@ -327,7 +325,7 @@ Public Class Form1
         ProgressBar1.Visible = False
         Me.Create.Cursor = Cursors.Default
         ' The tree is rebuilt only after a save, using the same project type as the creation.
-        If szExtract = True Then
+        If bExtract = True Then
             If InstallerArg = True Then
                 ExtractInstaller()
             Else
@@ -784,13 +782,11 @@ Public Class Form1
         Dim ISWiComponent As ISWiAuto10.ISWiComponent
         Dim ISMComponent As String
         Dim oNode As TreeNode
-        Dim MyString As String
         pFeatures = ISWIFeature.Features
 
         ' Add the components of each child feature and recurse into its child features.
         For i = 1 To pFeatures.Count
             ISWiFeature2 = pFeatures.Item(i)
-            MyString = ISWiFeature2.Name
             For Each ISWiComponent In ISWiFeature2.ISWiComponents
                 ISMComponent = ISWiComponent.Name
                 CompArray(CompCount) = ISMComponent
